@@ -17,12 +17,12 @@ Public Class Form1
     End Sub
 
     Private Sub essen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles essen.Click
-        If laune.Value < 100 Then
+        If laune.Value < 91 Then
             laune.Value = laune.Value + 10
         Else
             MsgBox("Er ist zu gut gelaunt!")
         End If
-        If gewicht.Value < 100 Then
+        If gewicht.Value < 91 Then
             gewicht.Value = gewicht.Value + 10
         End If
     End Sub
@@ -62,7 +62,7 @@ Public Class Form1
     End Sub
 
     Private Sub schwänzen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles schwänzen.Click
-        If laune.Value < 100 Then
+        If laune.Value < 96 Then
             laune.Value = laune.Value + 5
         Else
             MsgBox("Er ist zu gut gelaunt!")
@@ -70,7 +70,7 @@ Public Class Form1
     End Sub
 
     Private Sub sims_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles sims.Click
-        If laune.Value < 100 Then
+        If laune.Value < 99 Then
             laune.Value = laune.Value + 2
         Else
             MsgBox("Er ist zu gut gelaunt!")
@@ -87,7 +87,7 @@ Public Class Form1
     End Sub
 
     Private Sub charmed_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles charmed.Click
-        If laune.Value < 100 Then
+        If laune.Value < 96 Then
             laune.Value = laune.Value + 5
         Else
             MsgBox("Er ist zu gut gelaunt!")
