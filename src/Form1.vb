@@ -244,8 +244,7 @@ Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Timer2 runs every 1 ms and re-syncs the three stacked pictures with laune. At exactly 66 or
-    ''' exactly 33, no branch matches, so the picture shown before stays visible.
+    ''' Timer2 runs every 1 ms and re-syncs the three stacked pictures with laune.
     ''' </summary>
     Private Sub Timer2_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer2.Tick
 
@@ -253,12 +252,12 @@ Public Class Form1
         'in ordnung=65-33
         'schlecht=32-0
 
-        If laune.Value > 66 Then
+        If laune.Value > 65 Then
             PictureBox2.Visible = False 'mittel
             PictureBox1.Visible = True 'gut
             PictureBox3.Visible = False 'schlecht
         End If
-        If laune.Value < 66 And laune.Value > 33 Then
+        If laune.Value < 66 And laune.Value > 32 Then
             PictureBox2.Visible = True 'mittel
             PictureBox1.Visible = False 'gut
             PictureBox3.Visible = False 'schlecht
