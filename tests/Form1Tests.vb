@@ -108,7 +108,9 @@ Public Class Form1Tests
     <InlineData("aufwachen", 50, 50, 48, 50, Nothing)>
     <InlineData("Button3", 50, 50, 45, 50, Nothing)>
     <InlineData("schlafen", 50, 50, 54, 52, Nothing)>
-    Public Sub Aktivitaet_AendertDieBalkenInnerhalbIhrerWaechter(ByVal knopf As String, ByVal laune As Integer, ByVal gewicht As Integer,
+    <InlineData("diät", 80, 20, 50, 50, "Timo ist gestorben!")>
+    <InlineData("NeuToolStripMenuItem", 80, 20, 50, 50, Nothing)>
+    Public Sub Klick_AendertDieBalkenInnerhalbDerWaechterUndMeldet(ByVal knopf As String, ByVal laune As Integer, ByVal gewicht As Integer,
                                                                ByVal launeDanach As Integer, ByVal gewichtDanach As Integer, ByVal meldung As String)
         Teil("laune").Value = laune
         Teil("gewicht").Value = gewicht
@@ -116,24 +118,6 @@ Public Class Form1Tests
         If meldung Is Nothing Then Assert.Null(gesehen) Else Assert.Contains(meldung, gesehen)
         Assert.Equal(launeDanach, Teil("laune").Value)
         Assert.Equal(gewichtDanach, Teil("gewicht").Value)
-    End Sub
-
-    <Fact>
-    Public Sub Diaet_SetztBeideBalkenAuf50UndMeldetDenTod()
-        Teil("laune").Value = 80
-        Teil("gewicht").Value = 20
-        Assert.Contains("Timo ist gestorben!", Klicken("diät"))
-        Assert.Equal(50, Teil("laune").Value)
-        Assert.Equal(50, Teil("gewicht").Value)
-    End Sub
-
-    <Fact>
-    Public Sub Neu_SetztBeideBalkenAuf50()
-        Teil("laune").Value = 80
-        Teil("gewicht").Value = 20
-        Klicken("NeuToolStripMenuItem")
-        Assert.Equal(50, Teil("laune").Value)
-        Assert.Equal(50, Teil("gewicht").Value)
     End Sub
 
     <Fact>
