@@ -254,7 +254,7 @@ Partial Class Form1
         '
         'SaveFileDialog1
         '
-        Me.SaveFileDialog1.Filter = "MegaPoky XXL Speicherungen(*.mpsav)|*mpsav"
+        Me.SaveFileDialog1.Filter = "MegaPoky XXL Speicherungen(*.mpsav)|*.mpsav"
         '
         'OpenFileDialog1
         '

@@ -201,42 +201,84 @@ Public Class Form1
     End Sub
 
     Private Sub klo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles klo.Click
-        laune.Value = laune.Value + 5
-        gewicht.Value = gewicht.Value - 1
+        If laune.Value < 96 Then
+            laune.Value = laune.Value + 5
+        Else
+            MsgBox("Er ist zu gut gelaunt!")
+        End If
+        If gewicht.Value > 0 Then
+            gewicht.Value = gewicht.Value - 1
+        End If
     End Sub
 
     Private Sub z_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles z.Click
-        laune.Value = laune.Value + 3
+        If laune.Value < 98 Then
+            laune.Value = laune.Value + 3
+        Else
+            MsgBox("Er ist zu gut gelaunt!")
+        End If
     End Sub
 
     Private Sub zähne_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles zähne.Click
-        laune.Value = laune.Value - 2
+        If laune.Value > 1 Then
+            laune.Value = laune.Value - 2
+        Else
+            MsgBox("Er ist zu mies gelaunt!")
+        End If
     End Sub
 
     Private Sub malen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles malen.Click
-        laune.Value = laune.Value + 3
-        gewicht.Value = gewicht.Value + 2
+        If laune.Value < 98 Then
+            laune.Value = laune.Value + 3
+        Else
+            MsgBox("Er ist zu gut gelaunt!")
+        End If
+        If gewicht.Value < 99 Then
+            gewicht.Value = gewicht.Value + 2
+        End If
     End Sub
 
     Private Sub waage_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles waage.Click
-        laune.Value = laune.Value - 6
+        If laune.Value > 5 Then
+            laune.Value = laune.Value - 6
+        Else
+            MsgBox("Er ist zu mies gelaunt!")
+        End If
     End Sub
 
     Private Sub spiegel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles spiegel.Click
-        laune.Value = laune.Value - 7
+        If laune.Value > 6 Then
+            laune.Value = laune.Value - 7
+        Else
+            MsgBox("Er ist zu mies gelaunt!")
+        End If
     End Sub
 
     Private Sub aufwachen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles aufwachen.Click
-        laune.Value = laune.Value - 2
+        If laune.Value > 1 Then
+            laune.Value = laune.Value - 2
+        Else
+            MsgBox("Er ist zu mies gelaunt!")
+        End If
     End Sub
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
-        laune.Value = laune.Value - 5
+        If laune.Value > 4 Then
+            laune.Value = laune.Value - 5
+        Else
+            MsgBox("Er ist zu mies gelaunt!")
+        End If
     End Sub
 
     Private Sub schlafen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles schlafen.Click
-        laune.Value = laune.Value + 4
-        gewicht.Value = gewicht.Value + 2
+        If laune.Value < 97 Then
+            laune.Value = laune.Value + 4
+        Else
+            MsgBox("Er ist zu gut gelaunt!")
+        End If
+        If gewicht.Value < 99 Then
+            gewicht.Value = gewicht.Value + 2
+        End If
     End Sub
 
     Private Sub laune_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles laune.Click
