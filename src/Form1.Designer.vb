@@ -48,7 +48,7 @@ Partial Class Form1
         Me.Timer1 = New System.Windows.Forms.Timer(Me.components)
         Me.HelpProvider1 = New System.Windows.Forms.HelpProvider
         Me.klo = New System.Windows.Forms.Button
-        Me.z = New System.Windows.Forms.Button
+        Me.baden = New System.Windows.Forms.Button
         Me.zähne = New System.Windows.Forms.Button
         Me.schlafen = New System.Windows.Forms.Button
         Me.aufwachen = New System.Windows.Forms.Button
@@ -279,15 +279,15 @@ Partial Class Form1
         Me.klo.Text = "Aufs Klo gehen"
         Me.klo.UseVisualStyleBackColor = True
         '
-        'z
+        'baden
         '
-        Me.z.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.z.Location = New System.Drawing.Point(444, 105)
-        Me.z.Name = "z"
-        Me.z.Size = New System.Drawing.Size(138, 65)
-        Me.z.TabIndex = 18
-        Me.z.Text = "Ein Bad nehmen"
-        Me.z.UseVisualStyleBackColor = True
+        Me.baden.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.baden.Location = New System.Drawing.Point(444, 105)
+        Me.baden.Name = "baden"
+        Me.baden.Size = New System.Drawing.Size(138, 65)
+        Me.baden.TabIndex = 18
+        Me.baden.Text = "Ein Bad nehmen"
+        Me.baden.UseVisualStyleBackColor = True
         '
         'zähne
         '
@@ -413,7 +413,7 @@ Partial Class Form1
         Me.Controls.Add(Me.aufwachen)
         Me.Controls.Add(Me.schlafen)
         Me.Controls.Add(Me.zähne)
-        Me.Controls.Add(Me.z)
+        Me.Controls.Add(Me.baden)
         Me.Controls.Add(Me.klo)
         Me.Controls.Add(Me.Label3)
         Me.Controls.Add(Me.Label2)
@@ -476,7 +476,7 @@ Partial Class Form1
     Friend WithEvents Timer1 As System.Windows.Forms.Timer
     Friend WithEvents HelpProvider1 As System.Windows.Forms.HelpProvider
     Friend WithEvents klo As System.Windows.Forms.Button
-    Friend WithEvents z As System.Windows.Forms.Button
+    Friend WithEvents baden As System.Windows.Forms.Button
     Friend WithEvents zähne As System.Windows.Forms.Button
     Friend WithEvents schlafen As System.Windows.Forms.Button
     Friend WithEvents aufwachen As System.Windows.Forms.Button

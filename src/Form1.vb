@@ -211,7 +211,7 @@ Public Class Form1
         End If
     End Sub
 
-    Private Sub z_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles z.Click
+    Private Sub baden_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles baden.Click
         If laune.Value < 98 Then
             laune.Value = laune.Value + 3
         Else

@@ -100,7 +100,7 @@ Public Class Form1Tests
     <InlineData("sims", 99, 50, 99, 50, "Er ist zu gut gelaunt!")>
     <InlineData("charmed", 96, 50, 96, 50, "Er ist zu gut gelaunt!")>
     <InlineData("klo", 50, 50, 55, 49, Nothing)>
-    <InlineData("z", 50, 50, 53, 50, Nothing)>
+    <InlineData("baden", 50, 50, 53, 50, Nothing)>
     <InlineData("zähne", 50, 50, 48, 50, Nothing)>
     <InlineData("malen", 50, 50, 53, 52, Nothing)>
     <InlineData("waage", 50, 50, 44, 50, Nothing)>
@@ -109,7 +109,7 @@ Public Class Form1Tests
     <InlineData("Button3", 50, 50, 45, 50, Nothing)>
     <InlineData("schlafen", 50, 50, 54, 52, Nothing)>
     <InlineData("klo", 96, 0, 96, 0, "Er ist zu gut gelaunt!")>
-    <InlineData("z", 98, 50, 98, 50, "Er ist zu gut gelaunt!")>
+    <InlineData("baden", 98, 50, 98, 50, "Er ist zu gut gelaunt!")>
     <InlineData("zähne", 1, 50, 1, 50, "Er ist zu mies gelaunt!")>
     <InlineData("malen", 98, 99, 98, 99, "Er ist zu gut gelaunt!")>
     <InlineData("waage", 5, 50, 5, 50, "Er ist zu mies gelaunt!")>
