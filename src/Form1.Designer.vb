@@ -52,7 +52,7 @@ Partial Class Form1
         Me.zähne = New System.Windows.Forms.Button
         Me.schlafen = New System.Windows.Forms.Button
         Me.aufwachen = New System.Windows.Forms.Button
-        Me.Button3 = New System.Windows.Forms.Button
+        Me.aufgaben = New System.Windows.Forms.Button
         Me.malen = New System.Windows.Forms.Button
         Me.waage = New System.Windows.Forms.Button
         Me.spiegel = New System.Windows.Forms.Button
@@ -316,14 +316,14 @@ Partial Class Form1
         Me.aufwachen.TabIndex = 21
         Me.aufwachen.Text = "Aufwachen"
         '
-        'Button3
+        'aufgaben
         '
-        Me.Button3.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Button3.Location = New System.Drawing.Point(156, 176)
-        Me.Button3.Name = "Button3"
-        Me.Button3.Size = New System.Drawing.Size(138, 65)
-        Me.Button3.TabIndex = 22
-        Me.Button3.Text = "Aufgaben machen"
+        Me.aufgaben.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.aufgaben.Location = New System.Drawing.Point(156, 176)
+        Me.aufgaben.Name = "aufgaben"
+        Me.aufgaben.Size = New System.Drawing.Size(138, 65)
+        Me.aufgaben.TabIndex = 22
+        Me.aufgaben.Text = "Aufgaben machen"
         '
         'malen
         '
@@ -409,7 +409,7 @@ Partial Class Form1
         Me.Controls.Add(Me.spiegel)
         Me.Controls.Add(Me.waage)
         Me.Controls.Add(Me.malen)
-        Me.Controls.Add(Me.Button3)
+        Me.Controls.Add(Me.aufgaben)
         Me.Controls.Add(Me.aufwachen)
         Me.Controls.Add(Me.schlafen)
         Me.Controls.Add(Me.zähne)
@@ -480,7 +480,7 @@ Partial Class Form1
     Friend WithEvents zähne As System.Windows.Forms.Button
     Friend WithEvents schlafen As System.Windows.Forms.Button
     Friend WithEvents aufwachen As System.Windows.Forms.Button
-    Friend WithEvents Button3 As System.Windows.Forms.Button
+    Friend WithEvents aufgaben As System.Windows.Forms.Button
     Friend WithEvents malen As System.Windows.Forms.Button
     Friend WithEvents waage As System.Windows.Forms.Button
     Friend WithEvents spiegel As System.Windows.Forms.Button

@@ -106,7 +106,7 @@ Public Class Form1Tests
     <InlineData("waage", 50, 50, 44, 50, Nothing)>
     <InlineData("spiegel", 50, 50, 43, 50, Nothing)>
     <InlineData("aufwachen", 50, 50, 48, 50, Nothing)>
-    <InlineData("Button3", 50, 50, 45, 50, Nothing)>
+    <InlineData("aufgaben", 50, 50, 45, 50, Nothing)>
     <InlineData("schlafen", 50, 50, 54, 52, Nothing)>
     <InlineData("klo", 96, 0, 96, 0, "Er ist zu gut gelaunt!")>
     <InlineData("baden", 98, 50, 98, 50, "Er ist zu gut gelaunt!")>
@@ -115,7 +115,7 @@ Public Class Form1Tests
     <InlineData("waage", 5, 50, 5, 50, "Er ist zu mies gelaunt!")>
     <InlineData("spiegel", 6, 50, 6, 50, "Er ist zu mies gelaunt!")>
     <InlineData("aufwachen", 1, 50, 1, 50, "Er ist zu mies gelaunt!")>
-    <InlineData("Button3", 4, 50, 4, 50, "Er ist zu mies gelaunt!")>
+    <InlineData("aufgaben", 4, 50, 4, 50, "Er ist zu mies gelaunt!")>
     <InlineData("schlafen", 97, 99, 97, 99, "Er ist zu gut gelaunt!")>
     <InlineData("diät", 80, 20, 50, 50, "Timo ist gestorben!")>
     <InlineData("NeuToolStripMenuItem", 80, 20, 50, 50, Nothing)>
