@@ -12,7 +12,7 @@ Public Class Form1
 
     End Sub
 
-    Private Sub ProgressBar1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles gewicht.Click
+    Private Sub gewicht_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles gewicht.Click
 
     End Sub
 
