@@ -262,7 +262,7 @@ Public Class Form1
         End If
     End Sub
 
-    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles aufgaben.Click
+    Private Sub aufgaben_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles aufgaben.Click
         If laune.Value > 4 Then
             laune.Value = laune.Value - 5
         Else
